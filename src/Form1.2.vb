@@ -201,6 +201,9 @@ Partial Public Class Form1
         LicenseInfo.loadConf_Encry(path, stConf, password_Conf)
         loadString_Conf(stConf)
 
+        'ユーザー定義関数設定処理
+        setFunc(funcNo)
+
         'READ license
         path = Directory.GetCurrentDirectory + "\tmt.lic"
 
@@ -222,9 +225,6 @@ Partial Public Class Form1
             btnSetting.Enabled = False
             meTitle += "  [異常] "
         End If
-
-        'ユーザー定義関数設定処理
-        setFunc(funcNo)
 
         ' The busy flags are cleared before the timers start, because the tick handlers check
         ' them.
@@ -482,8 +482,8 @@ Partial Public Class Form1
 
     Sub setTrackBar()
         tbxTrackBar_nokori.Text = 0
-        trackBackTimer.valTimer_CountDelay_100mSec = 0
-        trackBackTimer.valTimer_CountMain_100mSec = 0
+        trackBackState.valTimer_CountDelay_100mSec = 0
+        trackBackState.valTimer_CountMain_100mSec = 0
         sw_TrackBar.Reset()
         sw_TrackBar.Stop()
 
@@ -492,18 +492,18 @@ Partial Public Class Form1
         rbtnTrackBarMinit.Enabled = True
         rbtnTrackBarSec.Enabled = True
 
-        trackBackTimer.flgWait = False
-        trackBackTimer.flgCountMain = False
-        trackBackTimer.flgCountDown = False
+        trackBackState.flgWait = False
+        trackBackState.flgCountMain = False
+        trackBackState.flgCountDown = False
 
         lblTrackBarUNIT.Text = "(分)"
         btnStartTrackBar.Text = "スタート"
 
         ''ユーザー定義関数変数初期化処理
-        trackBackTimer.trackBar_Max = 60
-        trackBackTimer.trackBar_Min = 0
-        TrackBar1.Minimum = trackBackTimer.trackBar_Min
-        TrackBar1.Maximum = trackBackTimer.trackBar_Max
+        trackBackState.trackBar_Max = 60
+        trackBackState.trackBar_Min = 0
+        TrackBar1.Minimum = trackBackState.trackBar_Min
+        TrackBar1.Maximum = trackBackState.trackBar_Max
         lblTrackBarMax.Text = TrackBar1.Maximum
         lblTrackBarMin.Text = TrackBar1.Minimum
         lblTrackBar050.Text = (TrackBar1.Maximum + TrackBar1.Minimum) / 2
@@ -649,7 +649,7 @@ Partial Public Class Form1
             Form2.lblTimeNow.Text = Format(Now, "HH:mm:ss")
         End If
 
-        If trackBackTimer.flgWait Then
+        If trackBackState.flgWait Then
             If btnStartTrackBar.BackColor = Color.Yellow Then
                 btnStartTrackBar.BackColor = SystemColors.Control
             Else

@@ -179,7 +179,7 @@ Partial Public Class Form1
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
 
         ' While the bar is counting, dragging it does not change the set value.
-        If timerTrackBack.flgCountDown Then
+        If trackBackState.flgCountDown Then
             Exit Sub
         End If
 
@@ -230,26 +230,26 @@ Partial Public Class Form1
         Try
 
             '開始待機中か、スタート後かを
-            If timerTrackBack.flgCountDown And Not (timerTrackBack.flgWait) Then
+            If trackBackState.flgCountDown And Not (trackBackState.flgWait) Then
                 '残り設定時間　－　開始ボタン押下後　ー　カウントダウン中
 
                 'タイマーは設定済みだが、カウントダウン中にSTOPが押されている
                 btnStartTrackBar.BackColor = Color.Yellow
                 btnStartTrackBar.Text = "スタート"
-                timerTrackBack.flgWait = True
+                trackBackState.flgWait = True
                 sw_TrackBar.Stop()
 
-            ElseIf timerTrackBack.flgCountDown And timerTrackBack.flgWait Then
+            ElseIf trackBackState.flgCountDown And trackBackState.flgWait Then
                 '残り設定時間　－　開始ボタン押下後　ー　中断中
 
-                timerTrackBack.flgWait = False
+                trackBackState.flgWait = False
                 btnStartTrackBar.BackColor = Color.LimeGreen
                 sw_TrackBar.Start()
 
-            ElseIf Not (timerTrackBack.flgCountDown) Or Not (timerTrackBack.flgWait) Then
+            ElseIf Not (trackBackState.flgCountDown) Or Not (trackBackState.flgWait) Then
                 '残り設定時間　－　未開始
 
-                If 0 = timerTrackBack.valTimer_CountDelay_100mSec + nudTrackBarVal.Value Then
+                If 0 = trackBackState.valTimer_CountDelay_100mSec + nudTrackBarVal.Value Then
                     ' This test reads the delay left from the previous run, not nudStartDelay,
                     ' since the delay is only reloaded below.
                     Exit Sub
@@ -258,34 +258,34 @@ Partial Public Class Form1
                 sw_TrackBar.Start()
 
                 '開始までのカウントダウンを設定する
-                timerTrackBack.valTimer_CountDelay_100mSec = nudStartDelay.Value * 10
+                trackBackState.valTimer_CountDelay_100mSec = nudStartDelay.Value * 10
                 If rbtnTrackBarMinit.Checked Then
                     ' 3 minutes becomes 3 * 600 = 1800 units.
-                    timerTrackBack.valTimer_CountMain_100mSec = nudTrackBarVal.Value * (60 * 10)
+                    trackBackState.valTimer_CountMain_100mSec = nudTrackBarVal.Value * (60 * 10)
                 ElseIf rbtnTrackBarSec.Checked Then
                     ' 45 seconds becomes 450 units.
-                    timerTrackBack.valTimer_CountMain_100mSec = nudTrackBarVal.Value * 10
+                    trackBackState.valTimer_CountMain_100mSec = nudTrackBarVal.Value * 10
                 End If
 
                 'タイマーを起動する
                 btnStartTrackBar.BackColor = Color.LimeGreen
                 btnStartTrackBar.Text = "ストップ"
-                timerTrackBack.flgWait = False
-                timerTrackBack.flgCountDown = True
-                If timerTrackBack.valTimer_CountDelay_100mSec = 0 Then
+                trackBackState.flgWait = False
+                trackBackState.flgCountDown = True
+                If trackBackState.valTimer_CountDelay_100mSec = 0 Then
                     '開始まで数えないならば
 
-                    timerTrackBack.flgCountMain = True
+                    trackBackState.flgCountMain = True
 
                     ' The threshold is 600 units of 100 ms, which is 60 s.
-                    If 10 * 60 < timerTrackBack.valTimer_CountMain_100mSec Then
+                    If 10 * 60 < trackBackState.valTimer_CountMain_100mSec Then
 
                         'バーが10分を超える場合は分単位
-                        timerTrackBack.flgCountMain = False
+                        trackBackState.flgCountMain = False
 
-                        TrackBar1.Maximum = timerTrackBack.valTimer_CountDelay_100mSec
+                        TrackBar1.Maximum = trackBackState.valTimer_CountDelay_100mSec
                         ' The label shows minutes: 1800 units / 600 = 3.
-                        lblTrackBarMax.Text = CType(timerTrackBack.valTimer_CountMain_100mSec / (60 * 10), String)
+                        lblTrackBarMax.Text = CType(trackBackState.valTimer_CountMain_100mSec / (60 * 10), String)
                         ' The middle label is half of the maximum label, for example 1.5 when the
                         ' maximum is 3.
                         lblTrackBar050.Text = CType(Double.Parse(lblTrackBarMax.Text) / 2, String)
@@ -296,7 +296,7 @@ Partial Public Class Form1
                     Else
 
                         'タイマーは秒単位
-                        timerTrackBack.flgCountMain = True
+                        trackBackState.flgCountMain = True
                         ' 600 units give a 60 s bar.
                         TrackBar1.Maximum = 10 * 60
                         lblTrackBarMax.Text = CType(10 * 60, String)
@@ -310,7 +310,7 @@ Partial Public Class Form1
                     '開始までカウントダウンを行いたい場合
 
                     'カウントダウンは秒単位
-                    timerTrackBack.flgCountMain = False
+                    trackBackState.flgCountMain = False
                     ' The delay bar is 600 units, which is 60 s, so the labels read 60 and 30
                     ' seconds.
                     TrackBar1.Maximum = 60 * 10
@@ -318,7 +318,7 @@ Partial Public Class Form1
                     lblTrackBar050.Text = CType(30, String)
                     ' TrackBar requires Value to lie between Minimum and Maximum, so this depends
                     ' on the delay being at most 600 units.
-                    TrackBar1.Value = timerTrackBack.valTimer_CountDelay_100mSec
+                    TrackBar1.Value = trackBackState.valTimer_CountDelay_100mSec
                     TrackBar1.TickFrequency = TrackBar1.Maximum / 10
                     lblTrackBarUNIT.Text = "(秒)"
 
@@ -502,10 +502,10 @@ Handles btnSoundEntryCancel.DragEnter
         '選択されていればbtnSoundEntryのサウンドを
         'タイマーに関連付け、タイマーのサウンドに格納する
         If cbxSoundEntry_TrackBarStart.Checked = True Then
-            timerTrackBack.soundStart = soundFile
+            trackBackState.soundStart = soundFile
         End If
         If cbxSoundEntry_TrackBarEnd.Checked = True Then
-            timerTrackBack.soundEnd = soundFile
+            trackBackState.soundEnd = soundFile
         End If
         If cbxSoundEntry_TimerHHMM1.Checked = True Then
             timerNo = 0
@@ -599,10 +599,10 @@ Handles btnSoundEntryCancel.DragEnter
     ''' way.
     ''' </summary>
     Private Sub cbxSoundEntry_TrackBarStart_CheckedChanged(sender As Object, e As EventArgs) Handles cbxSoundEntry_TrackBarStart.CheckedChanged
-        exeMP3(0, timerTrackBack.soundStart)
+        exeMP3(0, trackBackState.soundStart)
     End Sub
     Private Sub cbxSoundEntry_TrackBarEnd_CheckedChanged(sender As Object, e As EventArgs) Handles cbxSoundEntry_TrackBarEnd.CheckedChanged
-        exeMP3(0, timerTrackBack.soundEnd)
+        exeMP3(0, trackBackState.soundEnd)
     End Sub
 
     Private Sub cbxSoundEntry_CountDownTimer1_CheckedChanged(sender As Object, e As EventArgs) Handles cbxSoundEntry_CountDownTimer1.CheckedChanged

@@ -131,11 +131,11 @@ Partial Public Class Form1
                         CStr(rbtnDispTimeNow_Mode13.Checked) & vbCrLf)
 
             'sound
-            MySB.Append("timerTrackBack.soundStart," & trackBackTimer.soundStart & vbCrLf)
+            MySB.Append("timerTrackBack.soundStart," & trackBackState.soundStart & vbCrLf)
             ' The sound lines below index TimerHHMM, TimerMM and countDownTimer at fixed
             ' positions. If an array is Nothing or shorter than the indexes used, the exception
             ' stops the build and the function returns False.
-            MySB.Append("timerTrackBack.soundEnd," & trackBackTimer.soundEnd & vbCrLf)
+            MySB.Append("timerTrackBack.soundEnd," & trackBackState.soundEnd & vbCrLf)
 
             'sound
             MySB.Append("TimerHHMM.sound," & _

@@ -149,9 +149,9 @@ Partial Public Class Form1
                         rbtnDispTimeNow_Mode13.Checked = words(8)
                     'サウンド
                     Case "timerTrackBack.soundStart"
-                        timerTrackBack.soundStart = words(1)
+                        trackBackState.soundStart = words(1)
                     Case "timerTrackBack.soundEnd"
-                        timerTrackBack.soundEnd = words(1)
+                        trackBackState.soundEnd = words(1)
                     Case "TimerHHMM.sound"
                         TimerHHMM(0).sound = words(1)
                         TimerHHMM(1).sound = words(2)

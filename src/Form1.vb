@@ -62,7 +62,6 @@ Partial Public Class Form1
 
     Private countDownEndTime() As DateTime
 
-    Private stopWatch As _stopWatch
 
     'タイマー
     Private TimerHHMM() As _TimerHHMM

@@ -7,7 +7,7 @@ Public Class Form_License
         Dim lic_file As String = System.IO.Directory.GetCurrentDirectory + "\" + "tmt.lic"
 
         ' The up-down maximum of 1000 keeps the Int16 conversion in range.
-        Form1.lic.MakeLicenseFile(lic_file, "it3uhnj3r1", Not cbxLicenseAuth.Checked, CType(nudLicenseTrial.Value, Int16))
+        Form1.LicenseInfo.MakeLicenseFile(lic_file, "it3uhnj3r1", Not cbxLicenseAuth.Checked, CType(nudLicenseTrial.Value, Int16))
 
     End Sub
 
