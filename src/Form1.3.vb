@@ -382,13 +382,11 @@ Partial Public Class Form1
     ''' If neither unit button is checked, the timer gets 0 s and the button text is empty.
     ''' </summary>
     Public Sub setCountDownVal(val As Short, timerNo As Short)
-        Dim valSec As Short
+        Dim valSec As ULong
         Dim setText As String = ""
 
         'タイマーに設定するカウントダウン秒数を格納する
         If rbtnCountDownrbtnMin.Checked Then
-            ' valSec is a Short, so a minutes value above 546 overflows (60 * 547 = 32820) before
-            ' the clamp below is reached.
             valSec = 60 * val
             setText = CType(val, String) & "分"
         ElseIf rbtnCountDownrbtnSec.Checked Then
@@ -396,11 +394,6 @@ Partial Public Class Form1
             setText = CType(val, String) & "秒"
         End If
 
-        ' The stored count is capped at 1000 s while the button text keeps the entered value; 20
-        ' minutes shows as 20分 but counts 1000 s.
-        If 1000 < valSec Then
-            valSec = 1000
-        End If
         countDownTimer(timerNo).countDown_sec = valSec
 
         'ボタンに表示するテキストを格納する

@@ -51,7 +51,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown2.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown2.Value), 0)
+                                setCountDownVal(Convert.ToInt16(nudCountDown2.Value), 1)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown2)
@@ -62,7 +62,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown3.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown3.Value), 0)
+                                setCountDownVal(Convert.ToInt16(nudCountDown3.Value), 2)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown3)
@@ -73,7 +73,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown4.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown4.Value), 0)
+                                setCountDownVal(Convert.ToInt16(nudCountDown4.Value), 3)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown4)
@@ -84,7 +84,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown5.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown5.Value), 0)
+                                setCountDownVal(Convert.ToInt16(nudCountDown5.Value), 4)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown5)
@@ -95,7 +95,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown6.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown6.Value), 0)
+                                setCountDownVal(Convert.ToInt16(nudCountDown6.Value), 5)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown6)

@@ -225,6 +225,7 @@ Partial Public Class Form1
             Me.lblscheduleTime.Size = New Size(Me.pnlscheduleTimer_Dataentry.Size.Width, Me.pnlscheduleTimer_Dataentry.Size.Height)
             Me.lblscheduleTime.Visible = True
             Call Form2.setDispDesin()
+            Form2.Show()
         ElseIf schedule.flgCount And Not schedule.flgWait Then
             sw_Schedule.Stop()
             schedule.flgWait = True
