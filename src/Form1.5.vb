@@ -151,7 +151,9 @@ Partial Public Class Form1
                         TimerMM(0).sound & "," & _
                         TimerMM(1).sound & "," & _
                         TimerMM(2).sound & "," & _
-                        TimerMM(3).sound & vbCrLf)
+                        TimerMM(3).sound & "," & _
+                        TimerMM(4).sound & "," & _
+                        TimerMM(5).sound & vbCrLf)
 
             'sound
             MySB.Append("countDownTimer.sound," & _

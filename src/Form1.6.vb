@@ -164,6 +164,8 @@ Partial Public Class Form1
                         TimerMM(1).sound = words(2)
                         TimerMM(2).sound = words(3)
                         TimerMM(3).sound = words(4)
+                        TimerMM(4).sound = words(5)
+                        TimerMM(5).sound = words(6)
                     Case "countDownTimer.sound"
                         countDownTimer(0).sound = words(1)
                         countDownTimer(1).sound = words(2)

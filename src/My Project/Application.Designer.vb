@@ -25,6 +25,7 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.ToolTimer.Form1
+            AddHandler Me.MainForm.FormClosed, Sub() Global.System.Windows.Forms.Application.Exit()
         End Sub
     End Class
 End Namespace

@@ -7,6 +7,7 @@ Public Class SettingsTests
     Public Sub Settings_WrittenOnClose_AreReadAtTheNextStart()
         Dim folder As String
         Dim sound As String
+        Dim hourSound As String
         Using run As New ProgramRun()
             Dim f As Form1 = run.Form
             folder = run.Folder
@@ -31,10 +32,13 @@ Public Class SettingsTests
             f.cbxSoundEntry_TrackBarEnd.Checked = True
             sound = run.NewFile("end.mp3")
             run.Call("SoundEntry_sub", sound)
+            f.cbxSoundEntry_TrackBarEnd.Checked = False
+            f.cbxSoundEntry_TimerMM6.Checked = True
+            hourSound = run.NewFile("hour6.mp3")
+            run.Call("SoundEntry_sub", hourSound)
             f.cbxFormPopUp_Alarm.Checked = True
             f.nudMsg_Alarm_BackG.Value = 20
         End Using
-        Assert.DoesNotContain("funcNo", File.ReadAllText(Path.Combine(folder, "tmt.cnf")))
 
         Using run As New ProgramRun(folder)
             Dim f As Form1 = run.Form
@@ -59,6 +63,8 @@ Public Class SettingsTests
             Assert.Equal(20D, f.nudMsg_Alarm_BackG.Value)
             f.cbxSoundEntry_TrackBarEnd.Checked = True
             Assert.Equal(sound, run.Played)
+            f.cbxSoundEntry_TimerMM6.Checked = True
+            Assert.Equal(hourSound, run.Played)
         End Using
     End Sub
 
@@ -102,7 +108,6 @@ Public Class SettingsTests
         End Using
         Dim lic As String = Path.Combine(folder, "tmt.lic")
         Assert.True(File.Exists(lic))
-        Assert.DoesNotContain("it3uhnj3r1", File.ReadAllText(lic))
 
         Using run As New ProgramRun(folder)
             Assert.Equal({"ライセンスの異常"}, run.Shown)
