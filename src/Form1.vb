@@ -62,7 +62,6 @@ Partial Public Class Form1
 
     Private countDownEndTime() As DateTime
 
-
     'タイマー
     Private TimerHHMM() As _TimerHHMM
     Private TimerMM() As _TimerMM

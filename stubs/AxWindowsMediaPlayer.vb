@@ -1,6 +1,6 @@
 ' Stand-in for the Windows Media Player control (AxWMPLib / WMPLib), a host player this machine
-' lacks. It plays nothing: a URL set while autoStart is on counts as playing and is written to
-' standard output as "AxWindowsMediaPlayer: play <url>".
+' lacks. It plays nothing: a URL set while autoStart is on is written to standard output as
+' "AxWindowsMediaPlayer: play <url>", and stop has nothing to stop.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
@@ -11,13 +11,12 @@ Namespace AxWMPLib
         Implements ISupportInitialize
 
         Private urlValue As String = ""
-        Friend playing As Boolean
 
         Public Property OcxState As AxHost.State
 
         Public ReadOnly Property settings As New WMPLib.WMPSettings()
 
-        Public ReadOnly Property Ctlcontrols As New WMPLib.WMPControls(Me)
+        Public ReadOnly Property Ctlcontrols As New WMPLib.WMPControls()
 
         Public Property URL As String
             Get
@@ -26,7 +25,6 @@ Namespace AxWMPLib
             Set(value As String)
                 urlValue = value
                 If settings.autoStart Then
-                    playing = True
                     Console.WriteLine("AxWindowsMediaPlayer: play " & value)
                 End If
             End Set
@@ -49,14 +47,7 @@ Namespace WMPLib
     End Class
 
     Public Class WMPControls
-        Private ReadOnly player As AxWMPLib.AxWindowsMediaPlayer
-
-        Friend Sub New(player As AxWMPLib.AxWindowsMediaPlayer)
-            Me.player = player
-        End Sub
-
         Public Sub [stop]()
-            player.playing = False
         End Sub
     End Class
 
