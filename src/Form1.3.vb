@@ -244,14 +244,13 @@ Partial Public Class Form1
 
                 trackBackState.flgWait = False
                 btnStartTrackBar.BackColor = Color.LimeGreen
+                btnStartTrackBar.Text = "ストップ"
                 sw_TrackBar.Start()
 
             ElseIf Not (trackBackState.flgCountDown) Or Not (trackBackState.flgWait) Then
                 '残り設定時間　－　未開始
 
-                If 0 = trackBackState.valTimer_CountDelay_100mSec + nudTrackBarVal.Value Then
-                    ' This test reads the delay left from the previous run, not nudStartDelay,
-                    ' since the delay is only reloaded below.
+                If 0 = nudStartDelay.Value + nudTrackBarVal.Value Then
                     Exit Sub
                 End If
 
@@ -283,7 +282,7 @@ Partial Public Class Form1
                         'バーが10分を超える場合は分単位
                         trackBackState.flgCountMain = False
 
-                        TrackBar1.Maximum = trackBackState.valTimer_CountDelay_100mSec
+                        TrackBar1.Maximum = trackBackState.valTimer_CountMain_100mSec
                         ' The label shows minutes: 1800 units / 600 = 3.
                         lblTrackBarMax.Text = CType(trackBackState.valTimer_CountMain_100mSec / (60 * 10), String)
                         ' The middle label is half of the maximum label, for example 1.5 when the
@@ -580,7 +579,7 @@ Handles btnSoundEntryCancel.DragEnter
 
             ' Assigning URL loads the file into the embedded player; with the player's default
             ' autoStart it starts playing, which is how the checkbox handlers preview a sound.
-            AxWindowsMediaPlayer1.URL = soundFile
+            Invoke(New MethodInvoker(Sub() AxWindowsMediaPlayer1.URL = soundFile))
 
         Catch ex As Exception
 

@@ -222,9 +222,8 @@ Partial Public Class Form1
             Dim remainingSec As Long = ts.Ticks / 10000000
 
             If Not stopWatchState.flgWaitStart Then '計測中
-                ' Elapsed time comes from DateTime.Now minus startDt; MainStopwatch is not read
-                ' here.
-                ts = dtNowTikTok - startDt
+                ' Elapsed time comes from MainStopwatch, which stands still while paused.
+                ts = MainStopwatch.Elapsed
                 Dim elapsedMSec As Long = ts.Ticks / 10000
                 Dim elapsedSec As Long = Math.Truncate(elapsedMSec / 1000)
                 Dim elapsedMin As Long = Math.Truncate(elapsedSec / 60) Mod 60
@@ -248,7 +247,7 @@ Partial Public Class Form1
                             ts = stopWatchState.startDateTime - dtNowTikTok
                         Loop While (0 < ts.Ticks)
                         startDt = DateTime.Now
-                        MainStopwatch.Start()
+                        MainStopwatch.Restart()
                         ' The first log line marks the start, with zero elapsed time.
                         tbxStopWatchLog.Text = startDt.ToString("tthh時mm分ss秒fffミリ秒") & vbTab & "00:00:00.000" & vbCrLf
                         stopWatchState.flgWaitStart = False
@@ -316,7 +315,7 @@ Partial Public Class Form1
                 tbxStopWatchLog.Text = Now.ToString("tthh時mm分ss秒fffミリ秒") & vbTab & "00:00:00.000" & vbCrLf
                 startDt = DateTime.Now
                 stopWatchState.startDateTime = startDt
-                MainStopwatch.Start()
+                MainStopwatch.Restart()
             End If
             btnStopWatchStart.BackColor = Color.LimeGreen
             btnStopWatchStart.Text = "PAUSE"
@@ -334,7 +333,7 @@ Partial Public Class Form1
 
         ElseIf stopWatchState.flgCount = True And (stopWatchState.flgWait = False) Then '計測中
             dt = DateTime.Now
-            ElapsedTime = dt - startDt
+            ElapsedTime = MainStopwatch.Elapsed
             Dim elapsedMSec As Long = ElapsedTime.Ticks / 10000
             Dim elapsedSec As Long = Math.Truncate(elapsedMSec / 1000)
             Dim elapsedMin As Long = Math.Truncate(elapsedSec / 60) Mod 60
@@ -373,7 +372,7 @@ Partial Public Class Form1
     '**************************************************************
     Private Sub writeStopWatchLog2Tbx(ByVal mes As String)
         Dim dt As DateTime = DateTime.Now
-        ElapsedTime = dt - startDt
+        ElapsedTime = MainStopwatch.Elapsed
         Dim elapsedMSec As Long = ElapsedTime.Ticks / 10000
 
         ' Nothing is written while idle (flgCount False).
@@ -418,7 +417,7 @@ Partial Public Class Form1
 
     '---------------------------------------------------------------
     Private Sub btnWriteLogFile_Click(sender As Object, e As EventArgs) Handles btnWriteLogFile.Click
-        ' Any failure, including a missing Log folder, is swallowed, and nothing is saved.
+        ' Any failure, including a missing Log folder, is shown in a warning, and nothing is saved.
         Try
             ' The file name uses 12-hour time with an AM/PM marker and no date. Saving again
             ' within the same second appends to the same file.
@@ -429,6 +428,7 @@ Partial Public Class Form1
             sw.WriteLine(tbxStopWatchLog.Text)
             sw.Close()
         Catch ex As Exception
+            MsgBox("ログファイルを保存できません。" + vbCrLf + ex.Message, , "警告")
         End Try
     End Sub
 

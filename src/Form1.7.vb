@@ -175,7 +175,7 @@ Partial Public Class Form1
             ' Any failure in assigning the URL is swallowed, so a bad path gives silence, not an
             ' error.
             Try
-                Me.AxWindowsMediaPlayer1.URL = schedule.soundFile
+                Me.Invoke(New MethodInvoker(Sub() Me.AxWindowsMediaPlayer1.URL = schedule.soundFile))
             Catch ex As Exception
             End Try
         End If
@@ -335,11 +335,8 @@ Partial Public Class Form1
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 '-------------------------------------------------------------------
                 Call CType(LicenseInfo, ToolJaltalorBase.EncryFile).loadData(OpenFileDialog1.FileName, str)
-                ' loadSchedule returns False on failure without throwing, so reaching the next
-                ' line does not prove the data was parsed.
-                Call loadSchedule(str)
                 '-------------------------------------------------------------------
-                lblMesScheduleFile.Text = "読み出し完了"
+                lblMesScheduleFile.Text = If(loadSchedule(str), "読み出し完了", "読み出し失敗")
                 '-------------------------------------------------------------------
                 Call dispScheduleList(False)
             Else
@@ -393,6 +390,9 @@ Partial Public Class Form1
             If schedule.dataNum > 1 Then
                 Me.btnScheduleUP.Enabled = True
                 Me.btnScheduleDown.Enabled = True
+            Else
+                Me.btnScheduleUP.Enabled = False
+                Me.btnScheduleDown.Enabled = False
             End If
             '--------------------------------------------------------------
             For i = schedule.dataNum To schedule.list.Length - 1

@@ -59,8 +59,8 @@ Public Class BarTimerTests
             f.rbtnTrackBarSec.Checked = True
             f.nudTrackBarVal.Value = 61
             f.btnStartTrackBar.PerformClick()
-            run.Pump(200)
             Assert.Equal(610, f.TrackBar1.Maximum)
+            run.Pump(200)
             Assert.Equal("(分)", f.lblTrackBarUNIT.Text)
             Assert.Equal("1:0", f.tbxTrackBar_nokori.Text)
 

@@ -67,7 +67,7 @@ Public Class StopWatchTests
     End Sub
 
     <Fact>
-    Public Sub StopWatchLog_PauseCarriesElapsed_ReStartNone_StopWhileIdleNothing()
+    Public Sub StopWatchPause_LeavesPausedTimeOut_LogsElapsed_ReStartNone_StopWhileIdleNothing()
         Using run As New ProgramRun()
             Dim f As Form1 = run.Form
             f.btnStopWatchReset.PerformClick()
@@ -76,7 +76,10 @@ Public Class StopWatchTests
             run.Pump(100)
             f.btnStopWatchStart.PerformClick()
             Assert.Equal("START", f.btnStopWatchStart.Text)
+            run.Pump(1000)
             f.btnStopWatchStart.PerformClick()
+            run.Pump(100)
+            Assert.Matches("^0:00:00\.[0-4]\d\d$", f.lblTimeMeasure.Text)
             Dim lines As String() = LogLines(f)
             Assert.Matches(vbTab & "0:00:00\.\d{3}" & vbTab & "Pause$", lines(1))
             Assert.Matches("秒" & vbTab & vbTab & vbTab & "ReStart$", lines(2))
