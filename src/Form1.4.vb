@@ -292,7 +292,6 @@ Partial Public Class Form1
     End Sub
 '================================
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnStopWatchStart.Click
-        Dim dt As DateTime
         ' The three branches follow flgCount/flgWait: False/False is idle, True/True is paused,
         ' and True/False is running.
         If stopWatchState.flgCount = False And (Not stopWatchState.flgWait) Then    '未計測
@@ -332,7 +331,6 @@ Partial Public Class Form1
             stopWatchState.flgWait = False
 
         ElseIf stopWatchState.flgCount = True And (stopWatchState.flgWait = False) Then '計測中
-            dt = DateTime.Now
             ElapsedTime = MainStopwatch.Elapsed
             Dim elapsedMSec As Long = ElapsedTime.Ticks / 10000
             Dim elapsedSec As Long = Math.Truncate(elapsedMSec / 1000)

@@ -172,12 +172,9 @@ Partial Public Class Form1
         If "" = schedule.soundFile Then
             SystemSounds.Asterisk.Play()
         Else
-            ' Any failure in assigning the URL is swallowed, so a bad path gives silence, not an
+            ' exeMP3 swallows any failure in assigning the URL, so a bad path gives silence, not an
             ' error.
-            Try
-                Me.Invoke(New MethodInvoker(Sub() Me.AxWindowsMediaPlayer1.URL = schedule.soundFile))
-            Catch ex As Exception
-            End Try
+            exeMP3(0, schedule.soundFile)
         End If
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
