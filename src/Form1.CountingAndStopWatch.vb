@@ -291,7 +291,7 @@ Partial Public Class Form1
         exeAlarm(3, countDownTimer(5).sound)
     End Sub
 '================================
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnStopWatchStart.Click
+    Private Sub btnStopWatchStart_Click(sender As Object, e As EventArgs) Handles btnStopWatchStart.Click
         ' The three branches follow flgCount/flgWait: False/False is idle, True/True is paused,
         ' and True/False is running.
         If stopWatchState.flgCount = False And (Not stopWatchState.flgWait) Then    '未計測
@@ -359,7 +359,7 @@ Partial Public Class Form1
         If MainStopwatch.IsRunning = True Then MainStopwatch.Reset()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnStopWatchReset.Click
+    Private Sub btnStopWatchReset_Click(sender As Object, e As EventArgs) Handles btnStopWatchReset.Click
         ' Must run before setStopWatch clears flgCount, because writeStopWatchLog2Tbx writes
         ' nothing when flgCount is False.
         writeStopWatchLog2Tbx("Stop")
@@ -398,7 +398,7 @@ Partial Public Class Form1
     End Function
 
     '**************************************************************
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btnStopWatchLog1.Click
+    Private Sub btnStopWatchLog1_Click(sender As Object, e As EventArgs) Handles btnStopWatchLog1.Click
         writeStopWatchLog2Tbx(Me.tbxStopWatchLog1.Text)
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles rbtnStartType_Normal.CheckedChanged
+    Private Sub rbtnStartType_Normal_CheckedChanged(sender As Object, e As EventArgs) Handles rbtnStartType_Normal.CheckedChanged
         pnlStartTypeDelay.Enabled = False
         pnlStartTypeAuto.Enabled = False
     End Sub

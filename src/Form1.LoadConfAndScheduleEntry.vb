@@ -205,7 +205,7 @@ Partial Public Class Form1
         Return ret
     End Function
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
         MsgBox(LicenseInfo.SoftWareName & vbCrLf & "Ver." & LicenseInfo.Ver & vbCrLf & LicenseInfo.CopyLight)
     End Sub
 

@@ -750,7 +750,7 @@ Partial Public Class Form1
         Return rtn
     End Function
 
-    Private Sub btnCountDown1m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown1.Click
+    Private Sub btnCountDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown1.Click
         ' countDownTimerNo is a shared field. Each button sets it before starting, and the repeat
         ' count comes from the NumericUpDown with the same number.
         countDownTimerNo = 0
@@ -758,31 +758,31 @@ Partial Public Class Form1
         countDown_Start(countDownTimerNo, btnCountDown1)
     End Sub
 
-    Private Sub btnCountDown2m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown2.Click
+    Private Sub btnCountDown2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown2.Click
         countDownTimerNo = 1
         countDownTimer(countDownTimerNo).repeatNum = NumericUpDown2_Repeat.Value
         countDown_Start(countDownTimerNo, btnCountDown2)
     End Sub
 
-    Private Sub btnCountDown3m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown3.Click
+    Private Sub btnCountDown3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown3.Click
         countDownTimerNo = 2
         countDownTimer(countDownTimerNo).repeatNum = NumericUpDown3_Repeat.Value
         countDown_Start(countDownTimerNo, btnCountDown3)
     End Sub
 
-    Private Sub btnCountDown4m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown4.Click
+    Private Sub btnCountDown4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown4.Click
         countDownTimerNo = 3
         countDownTimer(countDownTimerNo).repeatNum = NumericUpDown4_Repeat.Value
         countDown_Start(countDownTimerNo, btnCountDown4)
     End Sub
 
-    Private Sub btnCountDown5m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown5.Click
+    Private Sub btnCountDown5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown5.Click
         countDownTimerNo = 4
         countDownTimer(countDownTimerNo).repeatNum = NumericUpDown5_Repeat.Value
         countDown_Start(countDownTimerNo, btnCountDown5)
     End Sub
 
-    Private Sub btnCountDown6m_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown6.Click
+    Private Sub btnCountDown6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown6.Click
         countDownTimerNo = 5
         countDownTimer(countDownTimerNo).repeatNum = NumericUpDown6_Repeat.Value
         countDown_Start(countDownTimerNo, btnCountDown6)
