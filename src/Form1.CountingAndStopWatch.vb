@@ -17,13 +17,13 @@ Partial Public Class Form1
 
         For i As Short = 0 To 5
             If countDownTimer(i).flgCountDown And Not countDownTimer(i).flgWait Then
-                ' Despite the name, this holds whole seconds: ticks divided by
-                ' Stopwatch.Frequency. Assigning the Double to ULong rounds rather than truncates,
-                ' so 4.6 s becomes 5. offsetTicks is added to the stopwatch's own count.
-                Dim mSec As ULong = ((countDownTimer(i).offsetTicks + sw_CountDown(i).ElapsedTicks) / Stopwatch.Frequency) '秒単位の計測
+                ' Whole seconds: ticks divided by Stopwatch.Frequency. Assigning the Double to ULong
+                ' rounds rather than truncates, so 4.6 s becomes 5. offsetTicks is added to the
+                ' stopwatch's own count.
+                Dim countedSec As ULong = ((countDownTimer(i).offsetTicks + sw_CountDown(i).ElapsedTicks) / Stopwatch.Frequency) '秒単位の計測
                 ' The test is strictly less-than, so a 60-second period expires only once the
                 ' rounded count reaches 61, at about 60.5 s.
-                If countDownTimer(i).countDown_sec < mSec Then
+                If countDownTimer(i).countDown_sec < countedSec Then
                     ' Each expiry uses up one repeat. Reaching 0 ends the alarm; otherwise the
                     ' stopwatch restarts for another cycle.
                     countDownTimer(i).repeatNum -= 1
@@ -106,17 +106,17 @@ Partial Public Class Form1
                     End Select
 
                     ' Skips the text update for an alarm that just expired, because countDown_sec
-                    ' - mSec would go below zero for the finished run.
+                    ' - countedSec would go below zero for the finished run.
                     Continue For
                 End If
 
                 Dim w As String
                 ' Above 10 minutes the text shows minutes and seconds (725 s gives "12分5秒"); at
                 ' 600 s or less it shows plain seconds ("600秒").
-                If (countDownTimer(i).countDown_sec - mSec) > 10 * 60 Then
-                    w = Math.Truncate((countDownTimer(i).countDown_sec - mSec) / 60) & "分" & (countDownTimer(i).countDown_sec - mSec) Mod 60 & "秒"
+                If (countDownTimer(i).countDown_sec - countedSec) > 10 * 60 Then
+                    w = Math.Truncate((countDownTimer(i).countDown_sec - countedSec) / 60) & "分" & (countDownTimer(i).countDown_sec - countedSec) Mod 60 & "秒"
                 Else
-                    w = countDownTimer(i).countDown_sec - mSec & "秒"
+                    w = countDownTimer(i).countDown_sec - countedSec & "秒"
                 End If
 
                 ' Shows repeats left after the current one: repeatNum 3 gives "2[回]". Nothing is
@@ -215,9 +215,9 @@ Partial Public Class Form1
 
         If stopWatchState.flgCount And Not (stopWatchState.flgWait) Then
 
-            Dim dtNowTikTok As DateTime = DateTime.Now
+            Dim dtNow As DateTime = DateTime.Now
             ' Positive while the scheduled start is still ahead.
-            Dim ts As TimeSpan = stopWatchState.startDateTime - dtNowTikTok
+            Dim ts As TimeSpan = stopWatchState.startDateTime - dtNow
             ' 10,000,000 ticks make a second; conversion to Long rounds, so 2.6 s shows as 3.
             Dim remainingSec As Long = ts.Ticks / 10000000
 
@@ -243,8 +243,8 @@ Partial Public Class Form1
                     ' in the past gives a negative value, and the loop exits at once.
                     If milliSec < (100) Then
                         Do
-                            dtNowTikTok = DateTime.Now
-                            ts = stopWatchState.startDateTime - dtNowTikTok
+                            dtNow = DateTime.Now
+                            ts = stopWatchState.startDateTime - dtNow
                         Loop While (0 < ts.Ticks)
                         startDt = DateTime.Now
                         MainStopwatch.Restart()

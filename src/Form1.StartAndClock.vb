@@ -45,11 +45,11 @@ Partial Public Class Form1
         Dim stConf As String = ""
         makeString_SaveConf(stConf)
 
-        Dim filePass As String
+        Dim filePath As String
         ' The config is written to the current working directory, which can differ from the
         ' executable's folder. Form1_Load reads it from the same place.
-        filePass = Directory.GetCurrentDirectory + "\tmt.cnf"
-        LicenseInfo.saveConf_Encry(filePass, stConf, password_Conf)
+        filePath = Directory.GetCurrentDirectory + "\tmt.cnf"
+        LicenseInfo.saveConf_Encry(filePath, stConf, password_Conf)
 
     End Sub
 

@@ -72,7 +72,6 @@ Partial Public Class Form1
 
     'トラックバー
     Private sw_TrackBar As Stopwatch
-    Private trackBackTimer As TimerTrackBack
     Private countDownTimerNo As Short
 
     Dim MainStopwatch As Stopwatch
