@@ -38,7 +38,7 @@ Partial Public Class Form1
                             Else
                                 ' The next cycle's period is passed from nudCountDown1 as it
                                 ' stands now, not from the value used when the alarm started.
-                                setCountDownVal(Convert.ToInt16(nudCountDown1.Value), 0)
+                                setCountDownVal(nudCountDown1.Value, 0)
                                 sw_CountDown(i).Start()
                             End If
                             ' The alarm runs on its own thread so the tick does not wait for
@@ -51,7 +51,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown2.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown2.Value), 1)
+                                setCountDownVal(nudCountDown2.Value, 1)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown2)
@@ -62,7 +62,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown3.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown3.Value), 2)
+                                setCountDownVal(nudCountDown3.Value, 2)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown3)
@@ -73,7 +73,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown4.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown4.Value), 3)
+                                setCountDownVal(nudCountDown4.Value, 3)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown4)
@@ -84,7 +84,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown5.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown5.Value), 4)
+                                setCountDownVal(nudCountDown5.Value, 4)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown5)
@@ -95,7 +95,7 @@ Partial Public Class Form1
                                 countDownTimer(i).flgCountDown = False
                                 btnCountDown6.BackColor = SystemColors.Control
                             Else
-                                setCountDownVal(Convert.ToInt16(nudCountDown6.Value), 5)
+                                setCountDownVal(nudCountDown6.Value, 5)
                                 sw_CountDown(i).Start()
                             End If
                             Dim t As New Thread(AddressOf Me.alarm_CountDown6)
@@ -308,7 +308,7 @@ Partial Public Class Form1
             ElseIf rbtnStartType_Delay.Checked Then
                 stopWatchState.flgWaitStart = True
                 ' The start moment is now plus the spinner value in seconds.
-                stopWatchState.startDateTime = DateAdd("s", Convert.ToDouble(nudStartTypeDelay.Value), Now)
+                stopWatchState.startDateTime = DateAdd("s", nudStartTypeDelay.Value, Now)
             Else
                 stopWatchState.flgWaitStart = False
                 tbxStopWatchLog.Text = Now.ToString("tthh時mm分ss秒fffミリ秒") & vbTab & "00:00:00.000" & vbCrLf

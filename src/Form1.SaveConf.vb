@@ -93,13 +93,13 @@ Partial Public Class Form1
             ' SelectedIndex is -1 when nothing is selected in the list, so the font and style
             ' fields can hold -1. The colour fields run R, G, B, which is not the declaration
             ' order R, B, G.
-            MySB.Append(("ScheduleFont," & _
+            MySB.Append("ScheduleFont," & _
                         CStr(lbxFont_Schedule.SelectedIndex) & "," & _
                         CStr(lbxStyle_Schedule.SelectedIndex) & "," & _
                         CStr(nudFontSize_Schedule.Value) & "," & _
                         CStr(nudFontR_Schedule.Value) & "," & _
                         CStr(nudFontG_Schedule.Value) & "," & _
-                        CStr(nudFontB_Schedule.Value) & vbCrLf))
+                        CStr(nudFontB_Schedule.Value) & vbCrLf)
 
             ' The fields run R, G, B.
             MySB.Append("ScheduleMaker," & _
@@ -109,13 +109,13 @@ Partial Public Class Form1
 
             ' This uses the same field layout as ScheduleFont: font index, style index, size, R,
             ' G, B.
-            MySB.Append(("TimeFont," & _
+            MySB.Append("TimeFont," & _
                         CStr(lbxFont_Time.SelectedIndex) & "," & _
                         CStr(lbxStyle_Time.SelectedIndex) & "," & _
                         CStr(nudFontSize_Time.Value) & "," & _
                         CStr(nudFontR_Time.Value) & "," & _
                         CStr(nudFontG_Time.Value) & "," & _
-                        CStr(nudFontB_Time.Value) & vbCrLf))
+                        CStr(nudFontB_Time.Value) & vbCrLf)
 
             ' The display mode is saved as eight flags in the fixed order Mode0, 1, 2, 3, 10, 11,
             ' 12, 13. The position of the True field identifies the chosen mode, so adding or

@@ -281,13 +281,13 @@ Partial Public Class Form1
                 ' lbxStyle index 0–3 selects regular, bold, italic or bold-italic. Any other index
                 ' leaves the font unchanged. The font list index must be valid in listFont, so no
                 ' selection (-1) throws.
-                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), CType(nudFontSize_Schedule.Value, Single))
+                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), nudFontSize_Schedule.Value)
             Case 1
-                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), CType(nudFontSize_Schedule.Value, Single), FontStyle.Bold)
+                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), nudFontSize_Schedule.Value, FontStyle.Bold)
             Case 2
-                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), CType(nudFontSize_Schedule.Value, Single), FontStyle.Italic)
+                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), nudFontSize_Schedule.Value, FontStyle.Italic)
             Case 3
-                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), CType(nudFontSize_Schedule.Value, Single), FontStyle.Bold Or FontStyle.Italic)
+                schedule.fontLabl = New Font(listFont(lbxFont_Schedule.SelectedIndex), nudFontSize_Schedule.Value, FontStyle.Bold Or FontStyle.Italic)
             Case Else
         End Select
     End Sub
@@ -306,7 +306,7 @@ Partial Public Class Form1
             SaveFileDialog1.AddExtension = True
             SaveFileDialog1.Filter = "スケジュール　データファイル(*.dat)|*.dat"
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                CType(LicenseInfo, ToolJaltalorBase.EncryFile).saveData(SaveFileDialog1.FileName, str)
+                LicenseInfo.saveData(SaveFileDialog1.FileName, str)
                 '-----------------------------------------------------------------------------
                 lblMesScheduleFile.Text = "保存完了"
             Else
@@ -331,7 +331,7 @@ Partial Public Class Form1
             '-----------------------------------------------------------------------
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 '-------------------------------------------------------------------
-                Call CType(LicenseInfo, ToolJaltalorBase.EncryFile).loadData(OpenFileDialog1.FileName, str)
+                Call LicenseInfo.loadData(OpenFileDialog1.FileName, str)
                 '-------------------------------------------------------------------
                 lblMesScheduleFile.Text = If(loadSchedule(str), "読み出し完了", "読み出し失敗")
                 '-------------------------------------------------------------------
@@ -374,9 +374,9 @@ Partial Public Class Form1
                 ' line anywhere else also ends loading at that point.
                 If "" = buf2(0) Then Exit For
                 '--------------------------------------------------------------
-                schedule.list(i).hh = CShort(Int32.Parse(buf2(0))) '// Int32.Parseは整数型文字列を整数型に変換する
-                schedule.list(i).mm = CShort(Int32.Parse(buf2(1)))
-                schedule.list(i).ssX10 = CShort(Int32.Parse(buf2(2)))
+                schedule.list(i).hh = Int32.Parse(buf2(0)) '// Int32.Parseは整数型文字列を整数型に変換する
+                schedule.list(i).mm = Int32.Parse(buf2(1))
+                schedule.list(i).ssX10 = Int32.Parse(buf2(2))
                 schedule.list(i).total100mSec = UInt64.Parse(buf2(3)) '// Uint64.Parseは正整数型文字列を正整数型に変換する
                 schedule.list(i).soundFile = buf2(4)
                 schedule.list(i).mes = buf2(5)

@@ -509,7 +509,7 @@ Partial Public Class Form1
         lblTrackBar050.Text = (TrackBar1.Maximum + TrackBar1.Minimum) / 2
 
         TrackBar1.Value = 0
-        TrackBar1.TickFrequency = CInt(TrackBar1.Maximum / 10)
+        TrackBar1.TickFrequency = TrackBar1.Maximum / 10
         TrackBar1.SmallChange = 1
         TrackBar1.LargeChange = 5
 

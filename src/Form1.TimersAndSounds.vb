@@ -83,7 +83,7 @@ Partial Public Class Form1
 
                     If cbxTimerHHMM1.Checked Then
                         checkNo = 0
-                        setTime = getLimit(CShort(nudTimerHHMM1_Hour.Value), CShort(nudTimerHHMM1_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM1_Hour.Value, nudTimerHHMM1_Min.Value, 0)
                         ' The alarm fires only when the target from getLimit equals the current
                         ' time to the second.
                         If DateDiff("s", Now, setTime) = 0 Then
@@ -93,7 +93,7 @@ Partial Public Class Form1
                     End If
                     If cbxTimerHHMM2.Checked Then
                         checkNo = 1
-                        setTime = getLimit(CShort(nudTimerHHMM2_Hour.Value), CShort(nudTimerHHMM2_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM2_Hour.Value, nudTimerHHMM2_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
                             exeAlarm(3, TimerHHMM(checkNo).sound)
@@ -101,7 +101,7 @@ Partial Public Class Form1
                     End If
                     If cbxTimerHHMM3.Checked Then
                         checkNo = 2
-                        setTime = getLimit(CShort(nudTimerHHMM3_Hour.Value), CShort(nudTimerHHMM3_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM3_Hour.Value, nudTimerHHMM3_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
                             exeAlarm(3, TimerHHMM(checkNo).sound)
@@ -109,7 +109,7 @@ Partial Public Class Form1
                     End If
                     If cbxTimerHHMM4.Checked Then
                         checkNo = 3
-                        setTime = getLimit(CShort(nudTimerHHMM4_Hour.Value), CShort(nudTimerHHMM4_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM4_Hour.Value, nudTimerHHMM4_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
                             exeAlarm(3, TimerHHMM(checkNo).sound)
@@ -117,7 +117,7 @@ Partial Public Class Form1
                     End If
                     If cbxTimerHHMM5.Checked Then
                         checkNo = 4
-                        setTime = getLimit(CShort(nudTimerHHMM5_Hour.Value), CShort(nudTimerHHMM5_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM5_Hour.Value, nudTimerHHMM5_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
                             exeAlarm(3, TimerHHMM(checkNo).sound)
@@ -125,7 +125,7 @@ Partial Public Class Form1
                     End If
                     If cbxTimerHHMM6.Checked Then
                         checkNo = 5
-                        setTime = getLimit(CShort(nudTimerHHMM6_Hour.Value), CShort(nudTimerHHMM6_Min.Value), 0)
+                        setTime = getLimit(nudTimerHHMM6_Hour.Value, nudTimerHHMM6_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
                             exeAlarm(3, TimerHHMM(checkNo).sound)
@@ -197,13 +197,13 @@ Partial Public Class Form1
             ' value was changed.
             If valTrackBar < TrackBar1.Minimum Then
                 valTrackBar = TrackBar1.Minimum
-                tbxTrackBar_nokori.Text = CType(valTrackBar, String)
+                tbxTrackBar_nokori.Text = valTrackBar
 
                 tbxTrackBar_nokori.ForeColor = Color.Red
 
             ElseIf TrackBar1.Maximum < valTrackBar Then
                 valTrackBar = TrackBar1.Maximum
-                tbxTrackBar_nokori.Text = CType(valTrackBar, String)
+                tbxTrackBar_nokori.Text = valTrackBar
                 tbxTrackBar_nokori.ForeColor = Color.Red
             Else
                 tbxTrackBar_nokori.ForeColor = Color.Black
@@ -284,10 +284,10 @@ Partial Public Class Form1
 
                         TrackBar1.Maximum = trackBackState.valTimer_CountMain_100mSec
                         ' The label shows minutes: 1800 units / 600 = 3.
-                        lblTrackBarMax.Text = CType(trackBackState.valTimer_CountMain_100mSec / (60 * 10), String)
+                        lblTrackBarMax.Text = trackBackState.valTimer_CountMain_100mSec / (60 * 10)
                         ' The middle label is half of the maximum label, for example 1.5 when the
                         ' maximum is 3.
-                        lblTrackBar050.Text = CType(Double.Parse(lblTrackBarMax.Text) / 2, String)
+                        lblTrackBar050.Text = Double.Parse(lblTrackBarMax.Text) / 2
                         TrackBar1.Value = TrackBar1.Maximum
                         ' Maximum / 10 is a Double and is converted to Integer for TickFrequency.
                         TrackBar1.TickFrequency = TrackBar1.Maximum / 10
@@ -298,8 +298,8 @@ Partial Public Class Form1
                         trackBackState.flgCountMain = True
                         ' 600 units give a 60 s bar.
                         TrackBar1.Maximum = 10 * 60
-                        lblTrackBarMax.Text = CType(10 * 60, String)
-                        lblTrackBar050.Text = CType(10 * 30, String)
+                        lblTrackBarMax.Text = 10 * 60
+                        lblTrackBar050.Text = 10 * 30
                         TrackBar1.Value = TrackBar1.Maximum
                         TrackBar1.TickFrequency = TrackBar1.Maximum / 6
                         lblTrackBarUNIT.Text = "(秒)"
@@ -313,8 +313,8 @@ Partial Public Class Form1
                     ' The delay bar is 600 units, which is 60 s, so the labels read 60 and 30
                     ' seconds.
                     TrackBar1.Maximum = 60 * 10
-                    lblTrackBarMax.Text = CType(60, String)
-                    lblTrackBar050.Text = CType(30, String)
+                    lblTrackBarMax.Text = 60
+                    lblTrackBar050.Text = 30
                     ' TrackBar requires Value to lie between Minimum and Maximum, so this depends
                     ' on the delay being at most 600 units.
                     TrackBar1.Value = trackBackState.valTimer_CountDelay_100mSec
@@ -387,10 +387,10 @@ Partial Public Class Form1
         'タイマーに設定するカウントダウン秒数を格納する
         If rbtnCountDownrbtnMin.Checked Then
             valSec = 60 * val
-            setText = CType(val, String) & "分"
+            setText = val & "分"
         ElseIf rbtnCountDownrbtnSec.Checked Then
             valSec = val
-            setText = CType(val, String) & "秒"
+            setText = val & "秒"
         End If
 
         countDownTimer(timerNo).countDown_sec = valSec

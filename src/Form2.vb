@@ -31,7 +31,7 @@ Public Class Form2
         pos.Y = screenHeight / 5
         ' Centres the label; with a width of 1920 and a label width of 733, 960 - 366.5 rounds to
         ' 594.
-        pos.X = CType(screenWidth / 2 - lblscheduleTime.Size.Width / 2, Integer)
+        pos.X = screenWidth / 2 - lblscheduleTime.Size.Width / 2
         lblscheduleTime.Location = New Point(pos.X, pos.Y)
 
         lblScheduleNextTime_title.Location = New Point(screenWidth / 4, screenHeight / 2)
