@@ -521,9 +521,8 @@ Partial Public Class Form1
 
     Public Sub CalLimit(ByRef limitTime As DateTime, ByVal WaitSec As Int32)
         'limitTime に WaitSec秒後の時間をセットする
-        Dim d As DateTime = Now()
         ' For example, WaitSec = 90 at 10:00:00 gives 10:01:30.
-        limitTime = DateAdd("s", WaitSec, d)
+        limitTime = DateAdd("s", WaitSec, Now())
 
     End Sub
 

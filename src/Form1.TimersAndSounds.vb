@@ -62,7 +62,6 @@ Partial Public Class Form1
             infoTimer(infoTimerNo).busy = True
 
             Dim setTime As DateTime
-            Dim checkNo As Short
 
 
             '60秒過ぎたら一旦待機、を解除
@@ -82,53 +81,47 @@ Partial Public Class Form1
                     flgTimerHHMM_Enable = True
 
                     If cbxTimerHHMM1.Checked Then
-                        checkNo = 0
                         setTime = getLimit(nudTimerHHMM1_Hour.Value, nudTimerHHMM1_Min.Value, 0)
                         ' The alarm fires only when the target from getLimit equals the current
                         ' time to the second.
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(0).sound)
                         End If
                     End If
                     If cbxTimerHHMM2.Checked Then
-                        checkNo = 1
                         setTime = getLimit(nudTimerHHMM2_Hour.Value, nudTimerHHMM2_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(1).sound)
                         End If
                     End If
                     If cbxTimerHHMM3.Checked Then
-                        checkNo = 2
                         setTime = getLimit(nudTimerHHMM3_Hour.Value, nudTimerHHMM3_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(2).sound)
                         End If
                     End If
                     If cbxTimerHHMM4.Checked Then
-                        checkNo = 3
                         setTime = getLimit(nudTimerHHMM4_Hour.Value, nudTimerHHMM4_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(3).sound)
                         End If
                     End If
                     If cbxTimerHHMM5.Checked Then
-                        checkNo = 4
                         setTime = getLimit(nudTimerHHMM5_Hour.Value, nudTimerHHMM5_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(4).sound)
                         End If
                     End If
                     If cbxTimerHHMM6.Checked Then
-                        checkNo = 5
                         setTime = getLimit(nudTimerHHMM6_Hour.Value, nudTimerHHMM6_Min.Value, 0)
                         If DateDiff("s", Now, setTime) = 0 Then
                             alarmCount = 3
-                            exeAlarm(3, TimerHHMM(checkNo).sound)
+                            exeAlarm(3, TimerHHMM(5).sound)
                         End If
                     End If
 
@@ -136,33 +129,27 @@ Partial Public Class Form1
                     ' at that minute.
                     If cbxTimerMM1.Checked And nudTimerMM1.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 0
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(0).sound)
                     End If
                     If cbxTimerMM2.Checked And nudTimerMM2.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 1
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(1).sound)
                     End If
                     If cbxTimerMM3.Checked And nudTimerMM3.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 2
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(2).sound)
                     End If
                     If cbxTimerMM4.Checked And nudTimerMM4.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 3
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(3).sound)
                     End If
                     If cbxTimerMM5.Checked And nudTimerMM5.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 4
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(4).sound)
                     End If
                     If cbxTimerMM6.Checked And nudTimerMM6.Value = Minute(Now) Then
                         alarmCount = 3
-                        checkNo = 5
-                        exeAlarm(3, TimerMM(checkNo).sound)
+                        exeAlarm(3, TimerMM(5).sound)
                     End If
 
                 End If
@@ -479,9 +466,8 @@ Handles btnSoundEntryCancel.DragEnter
     End Sub
 
     Private Sub btnSoundEntryCancel_Click(sender As Object, e As EventArgs) Handles btnSoundEntryCancel.Click
-        Dim soundFile As String = ""
         ' The empty name is passed on so that every checked target loses its sound.
-        SoundEntry_sub(soundFile)
+        SoundEntry_sub("")
     End Sub
 
     ''' <summary>
@@ -489,8 +475,6 @@ Handles btnSoundEntryCancel.DragEnter
     ''' each checked target.
     ''' </summary>
     Private Sub SoundEntry_sub(soundFile As String)
-        Dim timerNo As Short
-
         '選択されていればbtnSoundEntryのサウンドを
         'タイマーに関連付け、タイマーのサウンドに格納する
         If cbxSoundEntry_TrackBarStart.Checked = True Then
@@ -500,76 +484,58 @@ Handles btnSoundEntryCancel.DragEnter
             trackBackState.soundEnd = soundFile
         End If
         If cbxSoundEntry_TimerHHMM1.Checked = True Then
-            timerNo = 0
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(0).sound = soundFile
         End If
         If cbxSoundEntry_TimerHHMM2.Checked = True Then
-            timerNo = 1
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(1).sound = soundFile
         End If
         If cbxSoundEntry_TimerHHMM3.Checked = True Then
-            timerNo = 2
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(2).sound = soundFile
         End If
         If cbxSoundEntry_TimerHHMM4.Checked = True Then
-            timerNo = 3
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(3).sound = soundFile
         End If
         If cbxSoundEntry_TimerHHMM5.Checked = True Then
-            timerNo = 4
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(4).sound = soundFile
         End If
         If cbxSoundEntry_TimerHHMM6.Checked = True Then
-            timerNo = 5
-            TimerHHMM(timerNo).sound = soundFile
+            TimerHHMM(5).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM1.Checked = True Then
-            timerNo = 0
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(0).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM2.Checked = True Then
-            timerNo = 1
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(1).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM3.Checked = True Then
-            timerNo = 2
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(2).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM4.Checked = True Then
-            timerNo = 3
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(3).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM5.Checked = True Then
-            timerNo = 4
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(4).sound = soundFile
         End If
         If cbxSoundEntry_TimerMM6.Checked = True Then
-            timerNo = 5
-            TimerMM(timerNo).sound = soundFile
+            TimerMM(5).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer1.Checked = True Then
-            timerNo = 0
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(0).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer2.Checked = True Then
-            timerNo = 1
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(1).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer3.Checked = True Then
-            timerNo = 2
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(2).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer4.Checked = True Then
-            timerNo = 3
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(3).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer5.Checked = True Then
-            timerNo = 4
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(4).sound = soundFile
         End If
         If cbxSoundEntry_CountDownTimer6.Checked = True Then
-            timerNo = 5
-            countDownTimer(timerNo).sound = soundFile
+            countDownTimer(5).sound = soundFile
         End If
     End Sub
 
