@@ -533,7 +533,7 @@ Partial Public Class Form1
                     Me.gbxTimerCountDown.Visible = True
                     Me.gbxTimerCountDown.Location = New Point(dst.X, dst.Y)
 
-                Case 3 'タイマーStopWathc
+                Case 3 'タイマーMM
                     btnSetting.Enabled = True
                     pnlSoundSetting.Location = New Point(0, Me.pnlDateTime.Size.Height)
                     Me.Size = New System.Drawing.Size(Me.pnlDateTime.Width + 12, Me.pnlDateTime.Height + Me.pnlSoundSetting.Size.Height + 45)

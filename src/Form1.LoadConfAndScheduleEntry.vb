@@ -173,7 +173,7 @@ Partial Public Class Form1
                         countDownTimer(3).sound = words(4)
                         countDownTimer(4).sound = words(5)
                         countDownTimer(5).sound = words(6)
-                    'Pick Mod
+                    'リピート
                     Case "NumericUpDown1_Repeat"
                         NumericUpDown1_Repeat.Value = Int32.Parse(words(1))
                     Case "NumericUpDown2_Repeat"

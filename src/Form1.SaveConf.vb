@@ -33,7 +33,7 @@ Partial Public Class Form1
             MySB.Append("TimerHHMM5," & CStr(cbxTimerHHMM5.Checked) & "," & CStr(nudTimerHHMM5_Hour.Value) & "," & CStr(nudTimerHHMM5_Min.Value) & vbCrLf)
             MySB.Append("TimerHHMM6," & CStr(cbxTimerHHMM6.Checked) & "," & CStr(nudTimerHHMM6_Hour.Value) & "," & CStr(nudTimerHHMM6_Min.Value) & vbCrLf)
 
-            'デフレタマ
+            '毎時タイマー
             MySB.Append("TimerMM1," & CStr(cbxTimerMM1.Checked) & "," & CStr(nudTimerMM1.Value) & vbCrLf)
             MySB.Append("TimerMM2," & CStr(cbxTimerMM2.Checked) & "," & CStr(nudTimerMM2.Value) & vbCrLf)
             MySB.Append("TimerMM3," & CStr(cbxTimerMM3.Checked) & "," & CStr(nudTimerMM3.Value) & vbCrLf)
@@ -69,7 +69,7 @@ Partial Public Class Form1
                         CStr(rbtnTrackBarMinit.Checked) & "," & _
                         CStr(rbtnTrackBarSec.Checked) & vbCrLf)
 
-            '小バー
+            'ストップウォッチ
             MySB.Append("StopWatchLog," & tbxStopWatchLog1.Text & "," & _
                         tbxStopWatchLog2.Text & "," & _
                         tbxStopWatchLog3.Text & "," & _

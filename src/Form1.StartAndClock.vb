@@ -11,10 +11,6 @@ Imports ToolDcatBase
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' VB array bounds are upper indexes, so (5) gives six timers, (2) three guards and (59) sixty
-    ''' end times.
-    ''' </summary>
     Public Sub New()
         LicenseInfo = New ToolDcatBase.License()
         funcNo = 0

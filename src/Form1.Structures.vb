@@ -1,14 +1,7 @@
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
-	''' <summary>
-	''' This is a value type, so assigning or passing it makes a copy. Changes to that copy do not
-	''' reach the stored timer.
-	''' </summary>
 	Public Structure _CountDownTimer
-		''' <summary>
-		''' Unsigned, so these fields cannot hold a negative value.
-		''' </summary>
 		Public offsetTicks As ULong
 		Public countDown_sec As ULong
 		Public flgCountDown As Boolean
@@ -22,23 +15,11 @@ Partial Public Class Form1
 	Public Structure _TimerMM
 		Public sound As String
 	End Structure
-	''' <summary>
-	''' Because this is a value type, setting busy on a copy leaves the original unset. Read and
-	''' write it through the same field.
-	''' </summary>
 	Public Structure TickGuard
 		Public busy As Boolean
 	End Structure
 
-	''' <summary>
-	''' Copying this structure copies the array and Font references, not their contents, so both
-	''' copies share list and fontLabl.
-	''' </summary>
 	Public Structure _schedule
-		''' <summary>
-		''' The entries are structures, so For Each yields copies. Updates such as alarmExe must go
-		''' through the indexed element.
-		''' </summary>
 		Public list() As ScheduleEntry
 		Public dataNo As Short
 		Public dataNum As Short

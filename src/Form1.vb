@@ -5,33 +5,15 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public LicenseInfo As ToolDcatBase.License
-    ''' <summary>
-    ''' A Public Const is copied into every assembly that reads it when that assembly is compiled,
-    ''' so a changed value reaches those assemblies only after they are rebuilt.
-    ''' </summary>
     Public Const password_Conf As String = "CONFIG_PASSWORD_PLACEHOLDER"
     Private meTitle As String
-    ''' <summary>
-    ''' Short ranges from -32768 to 32767. VB arithmetic is checked by default, so stepping past
-    ''' either end throws OverflowException rather than wrapping. The same holds for funcNo and
-    ''' countDownTimerNo.
-    ''' </summary>
     Private alarmCount As Short
-    ''' <summary>
-    ''' Color is a structure, so this field is never Nothing. Unset, it holds Color.Empty, and
-    ''' IsEmpty is the test for "not chosen yet".
-    ''' </summary>
     Private alarmCol As Color
 
     Private funcNo As Short
 
     Private dispSetting As Boolean
 
-    ''' <summary>
-    ''' Declared without a size, this array is Nothing until ReDim or assignment, and indexing it or
-    ''' reading Length before then throws NullReferenceException. The same holds for every array
-    ''' declared this way in this class.
-    ''' </summary>
     Private infoTimer() As TickGuard
 
     Public schedule As _schedule
@@ -39,24 +21,12 @@ Partial Public Class Form1
 
     Public listFont() As String
 
-    ''' <summary>
-    ''' Stopwatch reads a monotonic counter, so a change to the system clock does not shift its
-    ''' elapsed time, unlike a difference of two DateTime.Now values. The field stays Nothing until
-    ''' an instance is created.
-    ''' </summary>
     Private sw_Schedule As Stopwatch
 
-    ''' <summary>
-    ''' Each Bitmap holds a GDI+ handle. Replacing one without calling Dispose keeps the old handle
-    ''' alive until finalization.
-    ''' </summary>
     Dim FirstBitmap As Bitmap
     Dim SecondBitmap As Bitmap
     Dim ThirdBitmap As Bitmap
 
-    ''' <summary>
-    ''' Boolean fields start False, so the comparison stays off until code sets the flag.
-    ''' </summary>
     Private flgTimerHHMM_Enable As Boolean   'TimerHHMM変化点比較有効フラグ
     Private flgTimerHH_Enable As Boolean     'TimerHHMM変化点比較有効フラグ
 
@@ -75,20 +45,9 @@ Partial Public Class Form1
     Private countDownTimerNo As Short
 
     Dim MainStopwatch As Stopwatch
-    ''' <summary>
-    ''' Long keeps millisecond counts valid past Integer's limit: 2,147,483,647 ms is about 24.8
-    ''' days, while Long covers far longer runs.
-    ''' </summary>
     Dim millisec As Long
 
-    ''' <summary>
-    ''' A DateTime field starts as DateTime.MinValue, so an elapsed time taken from it before it is
-    ''' set comes out huge rather than zero.
-    ''' </summary>
     Dim startDt As DateTime
-    ''' <summary>
-    ''' Starts as TimeSpan.Zero until assigned.
-    ''' </summary>
     Dim ElapsedTime As TimeSpan
 
     Private components As System.ComponentModel.IContainer
