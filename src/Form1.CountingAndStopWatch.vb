@@ -171,7 +171,7 @@ Partial Public Class Form1
             ' More than 600 tenths (60 s) remain, so the bar uses a minute scale. Maximum is set
             ' before Value, since TrackBar rejects a Value outside Minimum..Maximum. Example: a
             ' 9000-tenth period gives a label of 15 and a midpoint of 7.5.
-            If (600) < (trackBackState.valTimer_CountMain_100mSec - deciSec) Then
+            If 600 < (trackBackState.valTimer_CountMain_100mSec - deciSec) Then
                 TrackBar1.Maximum = trackBackState.valTimer_CountMain_100mSec
                 lblTrackBarMax.Text = trackBackState.valTimer_CountMain_100mSec / 600
                 lblTrackBar050.Text = Single.Parse(lblTrackBarMax.Text) / 2
@@ -241,7 +241,7 @@ Partial Public Class Form1
                     ' Within 100 ms of the start time, or already past it, this tick spins until
                     ' the exact moment instead of waiting for a later tick. A start time already
                     ' in the past gives a negative value, and the loop exits at once.
-                    If milliSec < (100) Then
+                    If milliSec < 100 Then
                         Do
                             dtNow = DateTime.Now
                             ts = stopWatchState.startDateTime - dtNow
